@@ -1,0 +1,12 @@
+Namespace EvHo.Models
+
+Partial Friend NotInheritable Class TableGridView
+    Inherits System.Windows.Forms.UserControl
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+
+End Class
+
+End Namespace

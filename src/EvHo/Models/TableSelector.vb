@@ -1,0 +1,44 @@
+Imports Crisis.Geometry
+
+Namespace EvHo.Models
+
+Partial Friend NotInheritable Class TableSelector
+
+    Private myTables As Dictionary(Of String, DataTable)
+    Private ShapeSelected As Boolean = False
+    Private HorizontalIndex As Integer = 0
+    Private VerticalIndex As Integer = 0
+    Private DMTblSystem As EvHo.Reports.ChartForm
+    Private MActiveControl As Control
+    Private DimensionPort() As String = {"", "", ""}
+    Private ZoomFactor As Double
+    Private RightMButtonPressed As Boolean = False
+
+    Sub New(ByVal Lista As Dictionary(Of String, System.Data.DataTable))
+
+        ' This call is required by the Windows Form Designer.
+        Me.InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+        Me.myTables = Lista
+        Dim fronteraslln As String
+        ' Items appear in the order the dictionary gives its keys.
+        For Each fronteraslln In Me.myTables.Keys
+            Me.ComboBox1.Items.Add(fronteraslln)
+        Next
+        ' Lista must hold at least one table. The first key's table is shown at start.
+        Me.ComboBox1.SelectedIndex = 0
+        Me.DataGridView1.EditMode = DataGridViewEditMode.EditOnEnter
+        Me.InitializeTable(Me.myTables(Me.ComboBox1.SelectedItem))
+        Me.DMTblSystem = New EvHo.Reports.ChartForm
+
+        ' Manual start means the chart form opens at the Location it is given, not the default
+        ' placement.
+        Me.DMTblSystem.StartPosition = FormStartPosition.Manual
+
+    End Sub
+
+End Class
+
+End Namespace
