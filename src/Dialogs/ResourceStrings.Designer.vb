@@ -14,6 +14,34 @@ Namespace Dialogs
         
         Private resourceCulture As Global.System.Globalization.CultureInfo
         
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Dialogs.ResourceStrings", GetType(ResourceStrings).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+        
         Friend ReadOnly Property ErrMinMustBeLessThanMax() As String
             Get
                 Return ResourceManager.GetString("ErrMinMustBeLessThanMax", resourceCulture)
@@ -116,6 +144,12 @@ Namespace Dialogs
             End Get
         End Property
         
+        Friend ReadOnly Property GCSHP() As String
+            Get
+                Return ResourceManager.GetString("GCSHP", resourceCulture)
+            End Get
+        End Property
+        
         Friend ReadOnly Property ImportFromShapeFunctionNot() As String
             Get
                 Return ResourceManager.GetString("ImportFromShapeFunctionNot", resourceCulture)
@@ -158,6 +192,12 @@ Namespace Dialogs
             End Get
         End Property
         
+        Friend ReadOnly Property Key() As String
+            Get
+                Return ResourceManager.GetString("Key", resourceCulture)
+            End Get
+        End Property
+        
         Friend ReadOnly Property Loading() As String
             Get
                 Return ResourceManager.GetString("Loading", resourceCulture)
@@ -197,6 +237,30 @@ Namespace Dialogs
         Friend ReadOnly Property OpHumanImpact() As String
             Get
                 Return ResourceManager.GetString("opHumanImpact", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property OpNatural() As String
+            Get
+                Return ResourceManager.GetString("opNatural", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property OpSocial() As String
+            Get
+                Return ResourceManager.GetString("opSocial", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property SelVar() As String
+            Get
+                Return ResourceManager.GetString("SelVar", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property SinArchivo() As String
+            Get
+                Return ResourceManager.GetString("SinArchivo", resourceCulture)
             End Get
         End Property
         

@@ -39,6 +39,20 @@ Partial Friend NotInheritable Class TableSelector
 
     End Sub
 
+    ''' <summary>
+    ''' Shows the given table in the grid, with no column sortable.
+    ''' </summary>
+    Private Sub InitializeTable(ByVal dt As DataTable)
+        Me.DataGridView1.DataSource = dt
+        For Each CNames As DataGridViewColumn In Me.DataGridView1.Columns
+            CNames.SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Me.InitializeTable(Me.myTables(Me.ComboBox1.SelectedItem))
+    End Sub
+
 End Class
 
 End Namespace

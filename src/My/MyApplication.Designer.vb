@@ -1,5 +1,5 @@
-Namespace Dialogs
-    Partial Friend NotInheritable Class ApplicationHost
+Namespace My
+    Partial Friend NotInheritable Class MyApplication
         Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
 
         Public Sub New()
@@ -8,6 +8,10 @@ Namespace Dialogs
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = New Global.EvHo.Forms.MainForm()
         End Sub
     End Class
 End Namespace
