@@ -61,11 +61,13 @@ Partial Friend NotInheritable Class ImportDialog
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Size = New System.Drawing.Size(664, 280)
         Me.SplitContainer1.SplitterDistance = 300
         Me.SplitContainer1.Panel1.Controls.Add(Me.SplitContainer2)
         Me.SplitContainer1.Panel2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.TextBox1, Me.Button1, Me.Label2, Me.CheckBox1, Me.GroupBox1, Me.Label7, Me.Button2, Me.Button4})
         Me.SplitContainer2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer2.Orientation = System.Windows.Forms.Orientation.Horizontal
+        Me.SplitContainer2.Size = New System.Drawing.Size(300, 280)
         Me.SplitContainer2.SplitterDistance = 180
         Me.SplitContainer2.Panel1.Controls.Add(Me.PictureBox1)
         Me.SplitContainer2.Panel2.Controls.Add(Me.DataGridView1)

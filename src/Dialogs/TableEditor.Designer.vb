@@ -36,15 +36,18 @@ Partial Friend NotInheritable Class TableEditor
         Me.Button4.Location = New System.Drawing.Point(342, 29)
         Me.Button4.Size = New System.Drawing.Size(105, 25)
         Me.Button4.Text = "Button4"
-        Me.Button4.Visible = False
         Me.DataGridView1.Location = New System.Drawing.Point(3, 60)
         Me.DataGridView1.Size = New System.Drawing.Size(444, 187)
-        Me.DataGridView1.Visible = False
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox1, Me.Button1, Me.Button2, Me.Button3, Me.Button4, Me.DataGridView1})
         Me.Size = New System.Drawing.Size(450, 250)
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        ' Mono builds a bound grid's columns anew when the grid's handle is created: creating it here,
+        ' before the table is bound, keeps the column settings that the constructor makes.
+        Me.CreateHandle()
+        Me.DataGridView1.Visible = False
+        Me.Button4.Visible = False
     End Sub
 End Class
 

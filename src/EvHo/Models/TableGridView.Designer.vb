@@ -22,6 +22,9 @@ Partial Friend NotInheritable Class TableGridView
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        ' Mono builds a bound grid's columns anew when the grid's handle is created: creating it here,
+        ' before the table is bound, keeps the column settings that the constructor makes.
+        Me.CreateHandle()
     End Sub
 End Class
 

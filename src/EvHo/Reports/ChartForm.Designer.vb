@@ -37,7 +37,6 @@ Partial Friend NotInheritable Class ChartForm
         Me.chkDupl = New System.Windows.Forms.CheckBox()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.panel1.SuspendLayout()
-        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
@@ -86,7 +85,6 @@ Partial Friend NotInheritable Class ChartForm
         Me.Text = "ChartForm"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.panel1.ResumeLayout(False)
-        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
