@@ -34,8 +34,13 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub ImportDialogClosesOnAnotherMode()
-        Assert.True(New Global.Dialogs.ImportDialog(3, Columns("A"), "", 0, False).IsDisposed)
+    Public Sub ImportDialogClosesWhenShownWithoutAFileOrOnAnotherMode()
+        For Each dialog As Form In {ShapeDialogTests.ClosingMessages(Function() New Global.Dialogs.ImportDialog(2, Columns("A", "B"), "", 0, False)), New Global.Dialogs.ImportDialog(3, Columns("A"), "", 0, False)}
+            Using dialog
+                Assert.Equal(DialogResult.Cancel, dialog.ShowDialog())
+                Assert.False(dialog.Visible)
+            End Using
+        Next
     End Sub
 
     <Fact>

@@ -19,11 +19,18 @@ Public Class ShapeDialogTests
     Public Sub ClosesOnAFileItCannotRead()
         Dim file As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(file, "not a shape")
-        Assert.True(Open(file).IsDisposed)
+        Using dialog As Global.EvHo.Views.ShapeDialog = Open(file)
+            Assert.Equal(DialogResult.Cancel, dialog.ShowDialog())
+            Assert.False(dialog.Visible)
+        End Using
     End Sub
 
     Private Shared Function Open(ByVal file As String) As Global.EvHo.Views.ShapeDialog
-        ' The error message on a file that can't be read is modal: a timer closes it.
+        Return ClosingMessages(Function() New Global.EvHo.Views.ShapeDialog(New DataTable(), file, 0))
+    End Function
+
+    ' A form whose constructor shows a modal message on an error: a timer closes the message.
+    Friend Shared Function ClosingMessages(Of T)(ByVal create As Func(Of T)) As T
         Dim closer As New Timer With {.Interval = 500}
         AddHandler closer.Tick, Sub()
                                     For Each shownForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -32,7 +39,7 @@ Public Class ShapeDialogTests
                                 End Sub
         closer.Start()
         Try
-            Return New Global.EvHo.Views.ShapeDialog(New DataTable(), file, 0)
+            Return create()
         Finally
             closer.Stop()
         End Try

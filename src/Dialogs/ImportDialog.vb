@@ -50,7 +50,7 @@ Partial Friend NotInheritable Class ImportDialog
             If IsNothing(Me.FCstr) Then
 
                 MsgBox(ResourceStrings.SinArchivo(), MsgBoxStyle.OkOnly, Nothing)
-                Me.Close()
+                AddHandler Me.Load, Sub() Me.Close()
             End If
             Me.FCstr = st
             Me.Join2Index = Comboindex
@@ -71,7 +71,7 @@ Partial Friend NotInheritable Class ImportDialog
 
 
         Else
-            Me.Close()
+            AddHandler Me.Load, Sub() Me.Close()
         End If
 
         ComboBox3.Items.Clear()

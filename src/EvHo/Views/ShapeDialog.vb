@@ -11,8 +11,8 @@ Partial Friend NotInheritable Class ShapeDialog
     Private RightImg As Bitmap
     Private ToolTipTypeCompare As String = "RT"
     ''' <summary>
-    ''' The file is opened as a shape. If it can't be read, a message is shown and the form is
-    ''' closed.
+    ''' The file is opened as a shape. If it can't be read, a message is shown and the form closes
+    ''' as soon as it is loaded.
     ''' </summary>
     Sub New(ByVal dt As DataTable, ByVal file As String, ByVal MyShpHi As Integer)
 
@@ -24,7 +24,7 @@ Partial Friend NotInheritable Class ShapeDialog
         Me.MyShp = New ERN.FileTypes.Shape
         If Not Me.MyShp.OpenRead(file) Then
             MsgBox(Dialogs.ResourceStrings.ErrNoShap(), MsgBoxStyle.OkOnly, Nothing)
-            Me.Close()
+            AddHandler Me.Load, Sub() Me.Close()
         End If
         Me.CHI = MyShpHi
 
