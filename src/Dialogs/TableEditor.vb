@@ -50,8 +50,8 @@ Partial Friend NotInheritable Class TableEditor
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
 
-        For Each CNames As DataGridViewColumn In Me.DataGridView1.Columns
-            CNames.SortMode = DataGridViewColumnSortMode.NotSortable
+        For Each column As DataGridViewColumn In Me.DataGridView1.Columns
+            column.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
 
         ' Only column 0 and the last three stay visible. With 7 columns, 1 to 3 are hidden and 0,

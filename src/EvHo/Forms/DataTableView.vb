@@ -36,9 +36,9 @@ Partial Friend NotInheritable Class DataTableView
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
 
-        For Each CNames As DataGridViewColumn In Me.DataGridView1.Columns
+        For Each column As DataGridViewColumn In Me.DataGridView1.Columns
 
-            CNames.SortMode = DataGridViewColumnSortMode.NotSortable
+            column.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
 
     End Sub

@@ -22,8 +22,8 @@ Partial Friend NotInheritable Class TableGridView
 
 
         ' With sorting off, the grid keeps the table's own row order.
-        For Each CNames As DataGridViewColumn In Me.DataGridView1.Columns
-            CNames.SortMode = DataGridViewColumnSortMode.NotSortable
+        For Each column As DataGridViewColumn In Me.DataGridView1.Columns
+            column.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
 
         Me.DataGridView1.AllowUserToResizeRows = False

@@ -44,8 +44,8 @@ Partial Friend NotInheritable Class TableSelector
     ''' </summary>
     Private Sub InitializeTable(ByVal dt As DataTable)
         Me.DataGridView1.DataSource = dt
-        For Each CNames As DataGridViewColumn In Me.DataGridView1.Columns
-            CNames.SortMode = DataGridViewColumnSortMode.NotSortable
+        For Each column As DataGridViewColumn In Me.DataGridView1.Columns
+            column.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
     End Sub
 
