@@ -8,7 +8,7 @@ Partial Friend NotInheritable Class TableSelector
     Private ShapeSelected As Boolean = False
     Private HorizontalIndex As Integer = 0
     Private VerticalIndex As Integer = 0
-    Private DMTblSystem As EvHo.Reports.ChartForm
+    Private TableChart As EvHo.Reports.ChartForm
     Private MActiveControl As Control
     Private DimensionPort() As String = {"", "", ""}
     Private ZoomFactor As Double
@@ -22,20 +22,19 @@ Partial Friend NotInheritable Class TableSelector
         ' Add any initialization after the InitializeComponent() call.
 
         Me.myTables = Lista
-        Dim fronteraslln As String
         ' Items appear in the order the dictionary gives its keys.
-        For Each fronteraslln In Me.myTables.Keys
-            Me.ComboBox1.Items.Add(fronteraslln)
+        For Each tableName As String In Me.myTables.Keys
+            Me.ComboBox1.Items.Add(tableName)
         Next
         ' Lista must hold at least one table. The first key's table is shown at start.
         Me.ComboBox1.SelectedIndex = 0
         Me.DataGridView1.EditMode = DataGridViewEditMode.EditOnEnter
         Me.InitializeTable(Me.myTables(Me.ComboBox1.SelectedItem))
-        Me.DMTblSystem = New EvHo.Reports.ChartForm
+        Me.TableChart = New EvHo.Reports.ChartForm
 
         ' Manual start means the chart form opens at the Location it is given, not the default
         ' placement.
-        Me.DMTblSystem.StartPosition = FormStartPosition.Manual
+        Me.TableChart.StartPosition = FormStartPosition.Manual
 
     End Sub
 
