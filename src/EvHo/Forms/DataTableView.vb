@@ -2,7 +2,7 @@ Namespace EvHo.Forms
 
 Partial Friend NotInheritable Class DataTableView
 
-    Private DimensionsPUerto As Integer = 2
+    Private ColumnCount As Integer = 2
     Private TableGen As DataTable
     Private ControlFocus As Control
     Sub New(ByVal dt As DataTable)
@@ -15,7 +15,7 @@ Partial Friend NotInheritable Class DataTableView
         Me.TableGen = dt
 
         ' Holds the full column count, replacing the default 2. A five-column table gives 5.
-        Me.DimensionsPUerto = dt.Columns.Count
+        Me.ColumnCount = dt.Columns.Count
 
         Me.DataGridView1.DataSource = dt
 

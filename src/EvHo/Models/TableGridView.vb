@@ -2,7 +2,7 @@ Namespace EvHo.Models
 
 Partial Friend NotInheritable Class TableGridView
 
-    Private DimensionsPUerto As Integer = 2
+    Private ColumnCount As Integer = 2
     Private TableGen As DataTable
     Private Activar As Boolean = False
     ''' <summary>
