@@ -9,7 +9,7 @@ Partial Friend NotInheritable Class ImportDialog
     Private Join2Str As String = ""
     Private Join2Index As Integer = -1
     Private BindingAdded As Boolean = False
-    Private FLagIndex As Integer = 0
+    Private FlagIndex As Integer = 0
     Private MyShp As ERN.FileTypes.Shape
     Private ComboJoinShpIndex As Integer = -1
     Private JoinShpIndex As Integer = -1
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class ImportDialog
 
         End If
         Me.BindingAdded = ComboAdded
-        Dim rowditance As Integer = 0
+        Dim firstColumn As Integer = 0
         ComboBox1.Items.Clear()
         ComboBox1.Enabled = False
         If Me.FCindex = 1 Then
@@ -46,7 +46,7 @@ Partial Friend NotInheritable Class ImportDialog
         ElseIf Me.FCindex = 2 Then
             ' In mode 2 the first column of dt is left out of the column list. For columns A, B, C
             ' only B and C are listed.
-            rowditance = 1
+            firstColumn = 1
             If IsNothing(Me.FCstr) Then
 
                 MsgBox(ResourceStrings.SinArchivo(), MsgBoxStyle.OkOnly, Nothing)
@@ -75,7 +75,7 @@ Partial Friend NotInheritable Class ImportDialog
         End If
 
         ComboBox3.Items.Clear()
-        For i As Integer = rowditance To dt.Columns.Count - 1
+        For i As Integer = firstColumn To dt.Columns.Count - 1
             ComboBox3.Items.Add(dt.Columns.Item(i).ColumnName)
         Next
         ' This needs at least one listed column, so mode 2 needs two or more columns in dt.
